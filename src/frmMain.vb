@@ -76,7 +76,7 @@ Public Class frmMain
         txtStackHeightWindSpeed.DataBindings.Add(new Binding("Text",Me._dilutionInputMain,"StackHeightWindSpeed"))
         txtReceptorHeight.DataBindings.Add(new Binding("Text",Me._dilutionInputMain,"ReceptorHeight"))
         txtDownwindDistance.DataBindings.Add(new Binding("Text",Me._dilutionInputMain,"DownwindDistance"))
-        comboSurfaceClassification.DataBindings.Add(new Binding("SelectedValue",Me._dilutionInputMain,"SurfaceClassification",True))
+        comboSurfaceClassification.DataBindings.Add(new Binding("SelectedValue",Me._dilutionInputMain,"SurfaceClassification",True,DataSourceUpdateMode.Never))
         lblBuildingHeightSI.DataBindings.Add("Text",Me._dilutionInputMain,"BuildingHeightSi",True)
         lblVolumeFlowRateSI.DataBindings.Add("Text",Me._dilutionInputMain,"VolumeFlowRateSi",True)
         lblExitVelocitySI.DataBindings.Add("Text",Me._dilutionInputMain,"ExitVelocitySi",True)
