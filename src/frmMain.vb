@@ -96,6 +96,17 @@ Public Class frmMain
         Me.lblStackHeightWindSpeedSI.DataBindings(0).FormatString = "f2"
         Me.lblReceptorHeightSI.DataBindings(0).FormatString = "f2"
         Me.lblDownwindDistanceSI.DataBindings(0).FormatString = "f2"
+
+        ' Mono's bindings do not listen to PropertyChanged, so each change re-reads the controls
+        ' bound to the changed property.
+        AddHandler Me._dilutionInputMain.PropertyChanged,
+            Sub(sender, e)
+                For Each c As Control In Me.Controls
+                    For Each b As Binding In c.DataBindings
+                        If b.DataSource Is sender AndAlso b.BindingMemberInfo.BindingField = e.PropertyName Then b.ReadValue()
+                    Next
+                Next
+            End Sub
     End Sub
 
     ''' <summary>
