@@ -116,19 +116,12 @@ Public Class FormTests
         Assert.True(form.IsDisposed)
     End Sub
 
-    <Fact>
-    Sub Version_ShowsTheVersionMessage()
+    <Theory>
+    <InlineData("VersionToolStripMenuItem1", "Dispersion Calc, version 1.0")>
+    <InlineData("ContactToolStripMenuItem", "For questions about this program, ask the person or team who gave it to you.")>
+    Sub About_ShowsTheSettingsMessage(item As String, expected As String)
         Using form = Open()
-            Dim message = AnswerDialog(Sub() Menu(form, "AboutToolStripMenuItem", "VersionToolStripMenuItem1"))
-            Assert.Equal("Dispersion Calc, version 1.0", message)
-        End Using
-    End Sub
-
-    <Fact>
-    Sub Contact_ShowsTheContactMessage()
-        Using form = Open()
-            Dim message = AnswerDialog(Sub() Menu(form, "AboutToolStripMenuItem", "ContactToolStripMenuItem"))
-            Assert.Equal("For questions about this program, ask the person or team who gave it to you.", message)
+            Assert.Equal(expected, AnswerDialog(Sub() Menu(form, "AboutToolStripMenuItem", item)))
         End Using
     End Sub
 End Class
