@@ -78,7 +78,9 @@ Public Class DilutionInputs
         Set(ByVal value As Single)
             ' Setting the diameter stores a new ExitVelocity at the current flow. Example: 12 in
             ' and 1000 cfm give 1000 / 0.785 ≈ 1273 fpm. Going through ExitVelocity means its own
-            ' notifications fire as well, so some names are raised twice.
+            ' notifications fire as well, so some names are raised twice. The diameter already shown,
+            ' e.g. written back by a box that is only passed through, keeps the stored velocity.
+            If value = ExitDiameter Then Exit Property
             ExitVelocity = VolumeFlowRate / (Math.Pow(value / 12, 2) * 3.14159 / 4)
             NotifyPropertyChanged("ExitDiameter")
             NotifyPropertyChanged("ExitVelocity")

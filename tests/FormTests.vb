@@ -21,6 +21,8 @@ Public Class FormTests
         Using form = Open()
             Type(form, "txtBuildingHeight", "60")
             Assert.Equal("18.29", Text(form, "lblBuildingHeightSI"))
+            Type(form, "txtExitDiameter", "19.68")
+            Assert.Equal("1771", Text(form, "txtExitVelocity"))
             Type(form, "txtExitDiameter", "24")
             Assert.Equal("1190.48", Text(form, "txtExitVelocity"))
             Assert.Equal("0.61", Text(form, "lblExitDiameterSI"))
