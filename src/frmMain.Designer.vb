@@ -40,7 +40,7 @@ Partial Class frmMain
         Me.lblSurfaceClassification = New System.Windows.Forms.Label()
         Me.lblStackHeightWindSpeed = New System.Windows.Forms.Label()
         Me.lblReceptorHeight = New System.Windows.Forms.Label()
-        Me.lblDownwardDistance = New System.Windows.Forms.Label()
+        Me.lblDownwindDistance = New System.Windows.Forms.Label()
         Me.txtBuildingHeight = New System.Windows.Forms.TextBox()
         Me.txtVolumeFlowRate = New System.Windows.Forms.TextBox()
         Me.txtExitDiameter = New System.Windows.Forms.TextBox()
@@ -56,7 +56,7 @@ Partial Class frmMain
         Me.lblVolumeFlowRateSI = New System.Windows.Forms.Label()
         Me.lblExitVelocitySIUnits = New System.Windows.Forms.Label()
         Me.lblExitVelocitySI = New System.Windows.Forms.Label()
-        Me.lblExitDiamterSIUnits = New System.Windows.Forms.Label()
+        Me.lblExitDiameterSIUnits = New System.Windows.Forms.Label()
         Me.lblExitDiameterSI = New System.Windows.Forms.Label()
         Me.lblStackHeightSIUnits = New System.Windows.Forms.Label()
         Me.lblStackHeightSI = New System.Windows.Forms.Label()
@@ -64,7 +64,7 @@ Partial Class frmMain
         Me.lblStackHeightWindSpeedSI = New System.Windows.Forms.Label()
         Me.lblReceptorHeightSIUnits = New System.Windows.Forms.Label()
         Me.lblReceptorHeightSI = New System.Windows.Forms.Label()
-        Me.lblDownwardDistanceSIUnits = New System.Windows.Forms.Label()
+        Me.lblDownwindDistanceSIUnits = New System.Windows.Forms.Label()
         Me.lblDownwindDistanceSI = New System.Windows.Forms.Label()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.lblFm = New System.Windows.Forms.Label()
@@ -101,8 +101,8 @@ Partial Class frmMain
         Me.lblUhuLowerUnit = New System.Windows.Forms.Label()
         Me.lblNUpperUnit = New System.Windows.Forms.Label()
         Me.lblNLowerUnit = New System.Windows.Forms.Label()
-        Me.Label37 = New System.Windows.Forms.Label()
         Me.lblZoUpperUnit = New System.Windows.Forms.Label()
+        Me.lblZoLowerUnit = New System.Windows.Forms.Label()
         Me.lblZoUnit = New System.Windows.Forms.Label()
         Me.lblFmUnit = New System.Windows.Forms.Label()
         Me.lblHx = New System.Windows.Forms.Label()
@@ -318,15 +318,15 @@ Partial Class frmMain
         Me.lblReceptorHeight.TabIndex = 10
         Me.lblReceptorHeight.Text = "Receptor Height (ft):" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(Above Building Roof)"
         '
-        'lblDownwardDistance
+        'lblDownwindDistance
         '
-        Me.lblDownwardDistance.AutoSize = True
-        Me.lblDownwardDistance.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblDownwardDistance.Location = New System.Drawing.Point(16, 400)
-        Me.lblDownwardDistance.Name = "lblDownwardDistance"
-        Me.lblDownwardDistance.Size = New System.Drawing.Size(156, 17)
-        Me.lblDownwardDistance.TabIndex = 11
-        Me.lblDownwardDistance.Text = "Downwind Distance (ft):"
+        Me.lblDownwindDistance.AutoSize = True
+        Me.lblDownwindDistance.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDownwindDistance.Location = New System.Drawing.Point(16, 400)
+        Me.lblDownwindDistance.Name = "lblDownwindDistance"
+        Me.lblDownwindDistance.Size = New System.Drawing.Size(156, 17)
+        Me.lblDownwindDistance.TabIndex = 11
+        Me.lblDownwindDistance.Text = "Downwind Distance (ft):"
         '
         'txtBuildingHeight
         '
@@ -456,14 +456,14 @@ Partial Class frmMain
         Me.lblExitVelocitySI.Text = "0000.00"
         Me.lblExitVelocitySI.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'lblExitDiamterSIUnits
+        'lblExitDiameterSIUnits
         '
-        Me.lblExitDiamterSIUnits.AutoSize = True
-        Me.lblExitDiamterSIUnits.Location = New System.Drawing.Point(392, 198)
-        Me.lblExitDiamterSIUnits.Name = "lblExitDiamterSIUnits"
-        Me.lblExitDiamterSIUnits.Size = New System.Drawing.Size(22, 20)
-        Me.lblExitDiamterSIUnits.TabIndex = 28
-        Me.lblExitDiamterSIUnits.Text = "m"
+        Me.lblExitDiameterSIUnits.AutoSize = True
+        Me.lblExitDiameterSIUnits.Location = New System.Drawing.Point(392, 198)
+        Me.lblExitDiameterSIUnits.Name = "lblExitDiameterSIUnits"
+        Me.lblExitDiameterSIUnits.Size = New System.Drawing.Size(22, 20)
+        Me.lblExitDiameterSIUnits.TabIndex = 28
+        Me.lblExitDiameterSIUnits.Text = "m"
         '
         'lblExitDiameterSI
         '
@@ -528,14 +528,14 @@ Partial Class frmMain
         Me.lblReceptorHeightSI.Text = "0000.00"
         Me.lblReceptorHeightSI.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'lblDownwardDistanceSIUnits
+        'lblDownwindDistanceSIUnits
         '
-        Me.lblDownwardDistanceSIUnits.AutoSize = True
-        Me.lblDownwardDistanceSIUnits.Location = New System.Drawing.Point(392, 395)
-        Me.lblDownwardDistanceSIUnits.Name = "lblDownwardDistanceSIUnits"
-        Me.lblDownwardDistanceSIUnits.Size = New System.Drawing.Size(22, 20)
-        Me.lblDownwardDistanceSIUnits.TabIndex = 36
-        Me.lblDownwardDistanceSIUnits.Text = "m"
+        Me.lblDownwindDistanceSIUnits.AutoSize = True
+        Me.lblDownwindDistanceSIUnits.Location = New System.Drawing.Point(392, 395)
+        Me.lblDownwindDistanceSIUnits.Name = "lblDownwindDistanceSIUnits"
+        Me.lblDownwindDistanceSIUnits.Size = New System.Drawing.Size(22, 20)
+        Me.lblDownwindDistanceSIUnits.TabIndex = 36
+        Me.lblDownwindDistanceSIUnits.Text = "m"
         '
         'lblDownwindDistanceSI
         '
@@ -916,25 +916,25 @@ Partial Class frmMain
         Me.lblNLowerUnit.TabIndex = 68
         Me.lblNLowerUnit.Text = "( - )"
         '
-        'Label37
-        '
-        Me.Label37.AutoSize = True
-        Me.Label37.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.Label37.Location = New System.Drawing.Point(686, 193)
-        Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(19, 17)
-        Me.Label37.TabIndex = 67
-        Me.Label37.Text = "m"
-        '
         'lblZoUpperUnit
         '
         Me.lblZoUpperUnit.AutoSize = True
         Me.lblZoUpperUnit.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.lblZoUpperUnit.Location = New System.Drawing.Point(686, 165)
+        Me.lblZoUpperUnit.Location = New System.Drawing.Point(686, 193)
         Me.lblZoUpperUnit.Name = "lblZoUpperUnit"
         Me.lblZoUpperUnit.Size = New System.Drawing.Size(19, 17)
-        Me.lblZoUpperUnit.TabIndex = 66
+        Me.lblZoUpperUnit.TabIndex = 67
         Me.lblZoUpperUnit.Text = "m"
+        '
+        'lblZoLowerUnit
+        '
+        Me.lblZoLowerUnit.AutoSize = True
+        Me.lblZoLowerUnit.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
+        Me.lblZoLowerUnit.Location = New System.Drawing.Point(686, 165)
+        Me.lblZoLowerUnit.Name = "lblZoLowerUnit"
+        Me.lblZoLowerUnit.Size = New System.Drawing.Size(19, 17)
+        Me.lblZoLowerUnit.TabIndex = 66
+        Me.lblZoLowerUnit.Text = "m"
         '
         'lblZoUnit
         '
@@ -1624,8 +1624,8 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblUhuLowerUnit)
         Me.Controls.Add(Me.lblNUpperUnit)
         Me.Controls.Add(Me.lblNLowerUnit)
-        Me.Controls.Add(Me.Label37)
         Me.Controls.Add(Me.lblZoUpperUnit)
+        Me.Controls.Add(Me.lblZoLowerUnit)
         Me.Controls.Add(Me.lblZoUnit)
         Me.Controls.Add(Me.lblFmUnit)
         Me.Controls.Add(Me.lblBjResult)
@@ -1654,7 +1654,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblZoLower)
         Me.Controls.Add(Me.lblZo)
         Me.Controls.Add(Me.lblFm)
-        Me.Controls.Add(Me.lblDownwardDistanceSIUnits)
+        Me.Controls.Add(Me.lblDownwindDistanceSIUnits)
         Me.Controls.Add(Me.lblDownwindDistanceSI)
         Me.Controls.Add(Me.lblReceptorHeightSIUnits)
         Me.Controls.Add(Me.lblReceptorHeightSI)
@@ -1662,7 +1662,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblStackHeightWindSpeedSI)
         Me.Controls.Add(Me.lblStackHeightSIUnits)
         Me.Controls.Add(Me.lblStackHeightSI)
-        Me.Controls.Add(Me.lblExitDiamterSIUnits)
+        Me.Controls.Add(Me.lblExitDiameterSIUnits)
         Me.Controls.Add(Me.lblExitDiameterSI)
         Me.Controls.Add(Me.lblExitVelocitySIUnits)
         Me.Controls.Add(Me.lblExitVelocitySI)
@@ -1679,7 +1679,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.txtExitVelocity)
         Me.Controls.Add(Me.txtVolumeFlowRate)
         Me.Controls.Add(Me.txtBuildingHeight)
-        Me.Controls.Add(Me.lblDownwardDistance)
+        Me.Controls.Add(Me.lblDownwindDistance)
         Me.Controls.Add(Me.lblReceptorHeight)
         Me.Controls.Add(Me.lblStackHeightWindSpeed)
         Me.Controls.Add(Me.lblSurfaceClassification)
@@ -1721,7 +1721,7 @@ Partial Class frmMain
     Friend WithEvents lblExitVelocity As Label
     Friend WithEvents lblVolumeFlowRate As Label
     Friend WithEvents lblBuildingHeight As Label
-    Friend WithEvents lblDownwardDistance As Label
+    Friend WithEvents lblDownwindDistance As Label
     Friend WithEvents lblReceptorHeight As Label
     Friend WithEvents txtBuildingHeight As TextBox
     Friend WithEvents txtStackHeightWindSpeed As TextBox
@@ -1732,7 +1732,7 @@ Partial Class frmMain
     Friend WithEvents comboSurfaceClassification As ComboBox
     Friend WithEvents txtDownwindDistance As TextBox
     Friend WithEvents txtReceptorHeight As TextBox
-    Friend WithEvents lblDownwardDistanceSIUnits As Label
+    Friend WithEvents lblDownwindDistanceSIUnits As Label
     Friend WithEvents lblDownwindDistanceSI As Label
     Friend WithEvents lblReceptorHeightSIUnits As Label
     Friend WithEvents lblReceptorHeightSI As Label
@@ -1740,7 +1740,7 @@ Partial Class frmMain
     Friend WithEvents lblStackHeightWindSpeedSI As Label
     Friend WithEvents lblStackHeightSIUnits As Label
     Friend WithEvents lblStackHeightSI As Label
-    Friend WithEvents lblExitDiamterSIUnits As Label
+    Friend WithEvents lblExitDiameterSIUnits As Label
     Friend WithEvents lblExitDiameterSI As Label
     Friend WithEvents lblExitVelocitySIUnits As Label
     Friend WithEvents lblExitVelocitySI As Label
@@ -1758,8 +1758,8 @@ Partial Class frmMain
     Friend WithEvents lblUhuLowerUnit As Label
     Friend WithEvents lblNUpperUnit As Label
     Friend WithEvents lblNLowerUnit As Label
-    Friend WithEvents Label37 As Label
     Friend WithEvents lblZoUpperUnit As Label
+    Friend WithEvents lblZoLowerUnit As Label
     Friend WithEvents lblZoUnit As Label
     Friend WithEvents lblFmUnit As Label
     Friend WithEvents lblBjResult As Label
