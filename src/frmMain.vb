@@ -38,7 +38,7 @@ Public Class frmMain
         MsgBox(My.Settings.VersionMessage)
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This must run before InitSurfaceClassificationCombo. Setting SelectedIndex there raises
         ' SelectedIndexChanged, whose handler writes to this object.
         Me._dilutionInputMain = New DilutionInputs(49.2F, 3740, 1771, 20.0F, 0.65F, 15.66F,
@@ -58,7 +58,7 @@ Public Class frmMain
         comboSurfaceClassification.Items.Add(New DictionaryEntry("Suburban", 0.65F))
         comboSurfaceClassification.Items.Add(New DictionaryEntry("Urban", 2.0F))
         comboSurfaceClassification.DropDownStyle = ComboBoxStyle.DropDownList
-        ' Index 1 selects 0.65, the same value the constructor in Form1_Load passes, so the combo
+        ' Index 1 selects 0.65, the same value the constructor in frmMain_Load passes, so the combo
         ' and the input object agree at start.
         comboSurfaceClassification.SelectedIndex = 1
     End Sub
