@@ -145,13 +145,13 @@ Public Class DilutionOutputs
     ReadOnly Property NLower As Single
         Get
             ' Log10 needs ZoLower > 0, so SurfaceClassification must be positive.
-            Return 0.24 + + 0.096 * Math.Log10(ZoLower) + 0.016 * Math.Pow(Math.Log10(ZoLower), 2)
+            Return 0.24 + 0.096 * Math.Log10(ZoLower) + 0.016 * Math.Pow(Math.Log10(ZoLower), 2)
         End Get
     End Property
 
     ReadOnly Property NUpper As Single
         Get
-            Return 0.24 + + 0.096 * Math.Log10(ZoUpper) + 0.016 * Math.Pow(Math.Log10(ZoUpper), 2)
+            Return 0.24 + 0.096 * Math.Log10(ZoUpper) + 0.016 * Math.Pow(Math.Log10(ZoUpper), 2)
         End Get
     End Property
 
