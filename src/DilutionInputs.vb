@@ -222,7 +222,7 @@ Public Class DilutionInputs
         ' The area is flow/velocity in square feet, and the diameter in feet is scaled by 12 to
         ' inches. The value passes through FormatNumber, so it is rounded to two decimals.
         ' Example: 1000 cfm at 2000 fpm gives about 9.57 in.
-        Return FormatNumber((flowRate / exitVel * 4 / 3.14159) ^ 0.5 * 12, 2, , , )
+        Return FormatNumber((flowRate / exitVel * 4 / 3.14159) ^ 0.5 * 12, 2)
     End Function
 
 End Class
